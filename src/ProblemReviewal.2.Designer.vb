@@ -1,0 +1,49 @@
+Partial Class ProblemReviewal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SDBetweenPriorE6 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorE5 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorE4 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorE3 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorE2 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorE1 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorE0 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitE9 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitE8 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitE7 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitE6 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitE5 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitE4 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitU3 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitE3 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitU2 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitE2 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitU1 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitE1 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitU0 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinInitE0 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorU9 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorU8 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorU7 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorU6 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorU5 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorU4 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorU3 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorU2 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorU1 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorU0 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorE9 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorE8 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorE7 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorE6 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorE5 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorE4 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorE3 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorE2 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorE1 As System.Windows.Forms.Label
+    Friend WithEvents SDWithinPriorE0 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class ProblemReviewal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents dflnk2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents DetectionLimit0 As System.Windows.Forms.Label
+    Friend WithEvents DetectionLimit1 As System.Windows.Forms.Label
+    Friend WithEvents DetectionLimit2 As System.Windows.Forms.Label
+    Friend WithEvents DetectionLimit3 As System.Windows.Forms.Label
+    Friend WithEvents DetectionLimit4 As System.Windows.Forms.Label
+    Friend WithEvents DetectionLimit5 As System.Windows.Forms.Label
+    Friend WithEvents DetectionLimit6 As System.Windows.Forms.Label
+    Friend WithEvents DetectionLimit7 As System.Windows.Forms.Label
+    Friend WithEvents DetectionLimit8 As System.Windows.Forms.Label
+    Friend WithEvents DetectionLimit9 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents ok As System.Windows.Forms.Button
+    Friend WithEvents PrevPrior As System.Windows.Forms.Label
+    Friend WithEvents BurnIn As System.Windows.Forms.Label
+    Friend WithEvents Gibbs As System.Windows.Forms.Label
+    Friend WithEvents PrevInit As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents ArrowPanel As System.Windows.Forms.Panel
+    Friend WithEvents HigherMean0InExposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean0InUnexposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean1InUnexposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean1InExposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean2InUnexposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean2InExposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean3InUnexposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean3InExposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean4InUnexposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean4InExposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean5InUnexposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean5InExposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean6InUnexposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean6InExposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean7InUnexposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean7InExposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean8InUnexposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean8InExposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean9InUnexposed As System.Windows.Forms.Label
+    Friend WithEvents HigherMean9InExposed As System.Windows.Forms.Label
+    Friend WithEvents mainPanel As System.Windows.Forms.Panel
+    Friend WithEvents lblSDWithin As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,50 @@
+Partial Class ProblemReviewal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents testname7 As System.Windows.Forms.Label
+    Friend WithEvents testname6 As System.Windows.Forms.Label
+    Friend WithEvents testname5 As System.Windows.Forms.Label
+    Friend WithEvents testname4 As System.Windows.Forms.Label
+    Friend WithEvents testname3 As System.Windows.Forms.Label
+    Friend WithEvents testname2 As System.Windows.Forms.Label
+    Friend WithEvents testname1 As System.Windows.Forms.Label
+    Friend WithEvents testname0 As System.Windows.Forms.Label
+    Friend WithEvents testname9 As System.Windows.Forms.Label
+    Friend WithEvents testname8 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitE9 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitU8 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitE8 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitU7 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitE7 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitU6 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitE6 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitU5 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitE5 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitU4 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitE4 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitU3 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitE3 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitU2 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitE2 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitU1 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitE1 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitU0 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenInitE0 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorU9 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorU8 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorU7 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorU6 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorU5 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorU4 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorU3 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorU2 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorU1 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorU0 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorE9 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorE8 As System.Windows.Forms.Label
+    Friend WithEvents SDBetweenPriorE7 As System.Windows.Forms.Label
+End Class
