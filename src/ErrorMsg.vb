@@ -13,7 +13,7 @@ Public Class ErrorMsg
     ''' Opens the label text as a path with its default program.
     ''' </summary>
     Private Sub logfile_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles logfile.LinkClicked
-        System.Diagnostics.Process.Start(logfile.Text)
+        OpenWithDefaultProgram(logfile.Text)
     End Sub
 
     ''' <summary>
@@ -24,7 +24,7 @@ Public Class ErrorMsg
     End Sub
 
     Private Sub MainOutputFile_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles MainOutputFile.LinkClicked
-        System.Diagnostics.Process.Start(MainOutputFile.Text)
+        OpenWithDefaultProgram(MainOutputFile.Text)
     End Sub
 
     Private Sub ErrorMsg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -119,7 +119,7 @@ Public Class InputDataFiles
       Handles InputDataFileUnclassified.LinkClicked
 
         ' Opens the file with the program Windows associates with its type.
-        Process.Start(InputDataFileUnclassified.Text)
+        OpenWithDefaultProgram(InputDataFileUnclassified.Text)
 
     End Sub
 
@@ -127,7 +127,7 @@ Public Class InputDataFiles
       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) _
       Handles InputDataFileUnexposed.LinkClicked
 
-        Process.Start(InputDataFileUnexposed.Text)
+        OpenWithDefaultProgram(InputDataFileUnexposed.Text)
 
     End Sub
 
@@ -135,7 +135,7 @@ Public Class InputDataFiles
       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) _
       Handles InputDataFileExposed.LinkClicked
 
-        Process.Start(InputDataFileExposed.Text)
+        OpenWithDefaultProgram(InputDataFileExposed.Text)
 
     End Sub
 
@@ -144,7 +144,7 @@ Public Class InputDataFiles
       ByVal e As System.EventArgs _
     ) Handles MenuItem2.Click
 
-        Process.Start(Main.InstructionsManual)
+        OpenWithDefaultProgram(Main.InstructionsManual)
 
     End Sub
 

@@ -107,7 +107,7 @@ Public Class LogOrNot
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        System.Diagnostics.Process.Start(InstructionsManual)
+        OpenWithDefaultProgram(InstructionsManual)
     End Sub
 
     ''' <summary>

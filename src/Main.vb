@@ -1065,6 +1065,18 @@ Module Main
 
 
     ''' <summary>
+    ''' Opens a file or web page with the desktop's default program. Mono's shell execute starts
+    ''' only programs, so there the desktop's opener, xdg-open, is started with the path.
+    ''' </summary>
+    Sub OpenWithDefaultProgram(ByVal path As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & path & """")
+        Else
+            Process.Start(path)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Shows txt1 in the flag dialog, with " -- " and txt2 appended when txt2 is not empty.
     ''' </summary>
     Sub MyFlag(ByVal txt1 As String, Optional ByVal txt2 As String = "")

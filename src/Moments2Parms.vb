@@ -112,7 +112,7 @@ Public Class Moments2Parms
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        System.Diagnostics.Process.Start(InstructionsManual)
+        OpenWithDefaultProgram(InstructionsManual)
     End Sub
 
 End Class

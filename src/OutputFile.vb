@@ -96,7 +96,7 @@ Public Class OutputFile
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        System.Diagnostics.Process.Start(InstructionsManual)
+        OpenWithDefaultProgram(InstructionsManual)
     End Sub
 
     ''' <summary>

@@ -125,7 +125,7 @@ Public Class Prevalence
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        System.Diagnostics.Process.Start(InstructionsManual)
+        OpenWithDefaultProgram(InstructionsManual)
     End Sub
     Private Sub momentstoparms_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles momentstoparms.Click
         Dim m2p As New Moments2Parms

@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class ProblemReviewal
 	Inherits System.Windows.Forms.Form
 
-	Private No As Integer = -1
+	Friend No As Integer = -1
 	Private FirstLoad As Boolean = True
 	Private AnyIndividualMeans As Boolean = False
 	Private AnyGlobalMean As Boolean = False

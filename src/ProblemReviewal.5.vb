@@ -587,13 +587,12 @@ Partial Public Class ProblemReviewal
     End Function
     Private Sub dflnk0_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles dflnk0.LinkClicked
 
-        ' Opens the file with the program associated with it. A missing file or no associated
-        ' program makes Process.Start throw.
-        Process.Start(dflnk0.Text)
+        ' Opens the file with the program associated with it.
+        OpenWithDefaultProgram(dflnk0.Text)
     End Sub
     Private Sub dflnk1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles dflnk1.LinkClicked
 
-        Process.Start(dflnk1.Text)
+        OpenWithDefaultProgram(dflnk1.Text)
     End Sub
 
 End Class

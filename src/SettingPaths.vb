@@ -40,7 +40,7 @@ Public Class SettingPaths
 
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        System.Diagnostics.Process.Start(InstallManual)
+        OpenWithDefaultProgram(InstallManual)
     End Sub
 
     ''' <summary>

@@ -6,7 +6,7 @@ Partial Public Class ProblemReviewal
     Inherits System.Windows.Forms.Form
 
     Private Sub dflnk2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles dflnk2.LinkClicked
-        System.Diagnostics.Process.Start(dflnk2.Text)
+        OpenWithDefaultProgram(dflnk2.Text)
     End Sub
 
     ''' <summary>

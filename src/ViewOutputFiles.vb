@@ -17,7 +17,7 @@ Public Class ViewOutputFiles
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles HtmlDataFile.LinkClicked
         ' Opens the path in the link text with its associated program; the designer leaves the
         ' text empty, so the caller must fill it.
-        System.Diagnostics.Process.Start(HtmlDataFile.Text)
+        OpenWithDefaultProgram(HtmlDataFile.Text)
     End Sub
 
     Private Sub ClosePgm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePgm.Click
@@ -26,23 +26,23 @@ Public Class ViewOutputFiles
     End Sub
 
     Private Sub WinBUGSodc_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WinBUGSodc.LinkClicked
-        System.Diagnostics.Process.Start(WinBUGSodc.Text)
+        OpenWithDefaultProgram(WinBUGSodc.Text)
     End Sub
 
     Private Sub WinBUGStxt_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WinBUGStxt.LinkClicked
-        System.Diagnostics.Process.Start(WinBUGStxt.Text)
+        OpenWithDefaultProgram(WinBUGStxt.Text)
     End Sub
 
     Private Sub lblMainOutputFile_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblMainOutputFile.LinkClicked
-        System.Diagnostics.Process.Start(lblMainOutputFile.Text)
+        OpenWithDefaultProgram(lblMainOutputFile.Text)
     End Sub
 
     Private Sub pdf_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles pdf.LinkClicked
-        System.Diagnostics.Process.Start(pdf.Text)
+        OpenWithDefaultProgram(pdf.Text)
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        System.Diagnostics.Process.Start(Main.InstructionsManual)
+        OpenWithDefaultProgram(Main.InstructionsManual)
     End Sub
 
     Private Sub ViewOutputFiles_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

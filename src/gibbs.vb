@@ -81,6 +81,6 @@ Public Class gibbs
 
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        System.Diagnostics.Process.Start(InstructionsManual)
+        OpenWithDefaultProgram(InstructionsManual)
     End Sub
 End Class

@@ -498,7 +498,7 @@ Public Class inits
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         ' Opens the path with its default associated program.
-        System.Diagnostics.Process.Start(Main.InstructionsManual)
+        OpenWithDefaultProgram(Main.InstructionsManual)
     End Sub
 
 #End Region
