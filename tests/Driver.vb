@@ -9,6 +9,8 @@ Imports System.Threading
 ''' </summary>
 Friend Module Driver
     Private ReadOnly Scripts As New Dictionary(Of Form, Queue(Of Action))
+    Private ReadOnly ByType As New Dictionary(Of Type, Queue(Of Action(Of Form)))
+    Private ReadOnly Opened As New HashSet(Of Form)
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Unscripted As New List(Of String)
     Public WorkDir As String
@@ -41,6 +43,16 @@ Friend Module Driver
         Next
     End Sub
 
+    ''' <summary>
+    ''' Queues one action per showing of a dialog that the program makes anew each time.
+    ''' </summary>
+    Sub OnOpen(ByVal formType As Type, ByVal ParamArray actions As Action(Of Form)())
+        If Not ByType.ContainsKey(formType) Then ByType(formType) = New Queue(Of Action(Of Form))
+        For Each a As Action(Of Form) In actions
+            ByType(formType).Enqueue(a)
+        Next
+    End Sub
+
     Private Sub Play(ByVal form As Form)
         If Scripts(form).Count = 0 Then
             Unscripted.Add(form.Name)
@@ -70,7 +82,7 @@ Friend Module Driver
     ''' </summary>
     Sub RunProgram(ByVal args As String(), Optional ByVal setup As Action = Nothing)
         Dim failure As Exception = Nothing
-        Messages.Clear() : Unscripted.Clear() : Scripts.Clear()
+        Messages.Clear() : Unscripted.Clear() : Scripts.Clear() : ByType.Clear() : Opened.Clear()
         Dim ui As New Thread(
             Sub()
                 Try
@@ -110,6 +122,10 @@ Friend Module Driver
                 Exit For
             ElseIf f.GetType().Name = "DialogForm" Then
                 CType(f.AcceptButton, Button).PerformClick()
+                Exit For
+            ElseIf ByType.ContainsKey(f.GetType()) AndAlso Not Opened.Contains(f) AndAlso ByType(f.GetType()).Count > 0 Then
+                Opened.Add(f)
+                ByType(f.GetType()).Dequeue()(f)
                 Exit For
             End If
         Next

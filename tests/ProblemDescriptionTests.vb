@@ -20,6 +20,8 @@ Public Class ProblemDescriptionTests
         Return Args(1, InWork("scales.txt"), InWork("priors.txt"), InWork("logscales.txt"), "2", "6000", "30000")
     End Function
 
+    Private PrevalenceMoments, PriorMoments As String()
+
     ''' <summary>
     ''' Queues the entries of every step up to the review: two variables, benzene on the log scale
     ''' with the earlier prior, toluene with higher means expected in the exposed group.
@@ -60,12 +62,14 @@ Public Class ProblemDescriptionTests
         OnShow(Main.Prevalence,
             Sub()
                 Main.Prevalence.listboxPrevious.SelectedIndex = 0
+                Main.Prevalence.momentstoparms.PerformClick()
                 Main.Prevalence.ok.PerformClick()
             End Sub)
         OnShow(Main.PriorDistrns,
             Sub()
                 With Main.PriorDistrns
                     .listboxThisTest.SelectedIndex = 0
+                    .moments2parmsE.PerformClick()
                     Click(.testname1)
                     .CurrentTestLabel.Text = "Toluene prior"
                     .popmeanE.Text = "3" : .popsdE.Text = "1" : .sdbetweenEL.Text = "0" : .sdbetweenEU.Text = "2"
@@ -73,6 +77,19 @@ Public Class ProblemDescriptionTests
                     .NoDetectionLimit.Checked = True
                     .ok.PerformClick()
                 End With
+            End Sub)
+        ' The earlier prevalence prior, then the exposed below-detection prior, Beta(1, 9), are
+        ' given anew through their moments.
+        OnOpen(GetType(Moments2Parms),
+            Sub(m2p As Moments2Parms)
+                PrevalenceMoments = {m2p.mu.Text, m2p.sigma.Text}
+                m2p.mu.Text = "0.2"
+                m2p.Ok.PerformClick()
+            End Sub,
+            Sub(m2p As Moments2Parms)
+                PriorMoments = {m2p.mu.Text, m2p.sigma.Text}
+                m2p.mu.Text = "0.2" : m2p.sigma.Text = "0.1"
+                m2p.Ok.PerformClick()
             End Sub)
         OnShow(Main.Gibbs, Sub() Main.Gibbs.ok.PerformClick())
         OnShow(Main.inits,
@@ -127,11 +144,13 @@ Public Class ProblemDescriptionTests
                 ScriptOutputFile()
             End Sub)
         Assert.Equal({"Selected directory path (" & InWork("longer") & ") is " & InWork("longer").Length & " characters long, which exceeds allowed length."}, Messages)
+        Assert.Equal({"0.5", "0.1"}, PrevalenceMoments)
+        Assert.Equal({"0.1", CStr(Math.Sqrt(9 / 11) / 10)}, PriorMoments)
         Assert.Equal({"True", WorkDir, InWork("results.html"), " 2            40", "6000", "30000",
-            "Pilot study prevalence", "True", "0.5", "0.1",
+            "Pilot study prevalence", "True", "0.2", "0.1",
             InWork("unclassified.csv"), "True", InWork("unexposed.csv"), "True", InWork("exposed.csv"), "True", "ID", " 2 ",
             "True          True          Benzene", "Benzene pilot prior", "True", "True", "0.1", "False",
-            "False", "1", "9", "False", "1", "9",
+            "True", "0.2", "0.1", "False", "1", "9",
             "0", "2", "0", "1", "0", "1", "1", "2", "0", "1", "0", "1",
             "False         False         toluene", "Toluene prior", "True", "False",
             "1", "1", "0", "2", "3", "1", "0", "2",
@@ -190,7 +209,7 @@ Public Class ProblemDescriptionTests
             "Pilot study prevalence", "False", "2", "8",
             InWork("unclassified.csv"), "True", InWork("unexposed.csv"), "True", InWork("exposed.csv"), "True", "ID", " 2 ",
             "True          True          Benzene", "Benzene pilot prior", "True", "True", "0.1", "False",
-            "False", "1", "9", "False", "1", "9",
+            "True", "0.2", "0.1", "False", "1", "9",
             "0", "2", "0", "1", "0", "1", "1", "2", "0", "1", "0", "1",
             "True          False         toluene", "Toluene prior", "True", "False",
             "1", "1", "0", "2", "1", "1", "0", "2",
