@@ -1,5 +1,3 @@
-Imports System.Threading
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -69,7 +67,14 @@ Friend Module Driver
         Thread.CurrentThread.Abort()
     End Sub
 
+    ''' <summary>
+    ''' Clicks a label as a user would: only one that is shown and enabled.
+    ''' </summary>
     Sub Click(ByVal control As Control)
+        If Not (control.Visible AndAlso control.Enabled) Then
+            Unscripted.Add("click on " & control.Name)
+            StopRun()
+        End If
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
