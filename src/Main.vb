@@ -870,7 +870,7 @@ Module Main
             For i = 0 To NVarsAnalyzed - 1
                 PrintLine(1, Test(i).logScale, Test(i).IndividualLevelMeans, AnalyzedVar(i))
                 PrintLine(1, Test(i).Label)
-                PrintLine(1, CBool(Test(i).GroupWithLargerMean = 1))    ' True If unexposed (coded as 0) group has larger mean
+                PrintLine(1, CBool(Test(i).GroupWithLargerMean = 1))    ' True if the exposed (coded as 1) group has the larger mean
                 PrintLine(1, Test(i).AnyDetectionLimit)
                 If Test(i).AnyDetectionLimit Then
                     PrintLine(1, DecimalStr(CStr(Test(i).DetectionLimit), False))
