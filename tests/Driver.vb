@@ -13,6 +13,14 @@ Friend Module Driver
     Public ReadOnly Unscripted As New List(Of String)
     Public WorkDir As String
 
+    ''' <summary>
+    ''' A fresh folder for one test's files.
+    ''' </summary>
+    Sub NewWorkDir()
+        WorkDir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(WorkDir)
+    End Sub
+
     Function InWork(ByVal name As String) As String
         Return Path.Combine(WorkDir, name)
     End Function

@@ -4,8 +4,7 @@
 Public Class ModeTests
 
     Public Sub New()
-        WorkDir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(WorkDir)
+        NewWorkDir()
     End Sub
 
     <Fact>

@@ -4,8 +4,7 @@
 Public Class ProblemDescriptionTests
 
     Public Sub New()
-        WorkDir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(WorkDir)
+        NewWorkDir()
         File.WriteAllText(InWork("unclassified.csv"), "id,benzene,toluene" & vbLf & "1,0.8,2.1" & vbLf)
         File.WriteAllText(InWork("unexposed.csv"), "id,benzene,toluene" & vbLf & "2,0.2,1.1" & vbLf)
         File.WriteAllText(InWork("exposed.csv"), """ID"",Benzene,toluene" & vbLf & "3,1.9,3.5" & vbLf)
