@@ -1156,7 +1156,7 @@ Module Main
     ''' Compares the versions one dot-separated integer at a time from the left and stops at the
     ''' first part that differs. A part missing on one side counts as -1, so "1.2.0" is newer than
     ''' "1.2". Example: "1.10.0" against "1.9.3" gives 1 = 1, then 10 &gt; 9, so True. A part that
-    ''' is not an integer makes CInt throw.
+    ''' is not an integer makes CInt throw. Versions equal in every part give False.
     ''' </summary>
     Function VersionOnTheWebIsMoreRecent(ByVal wwwVersion As String) As Boolean
         ' Function takes input string (to prevent change)
@@ -1166,8 +1166,8 @@ Module Main
         Dim PkgVersionNum As String = Pkg.CurrentVersion
         Dim wwwVersionNum As Integer
         Dim PkgSubVersionNum As Integer
-        ' This early exit is what ends the loop for equal versions. Both strings run out together,
-        ' both sides then read -1 on every pass, and no part ever differs.
+        ' Identical strings are equal at once. Versions written differently but equal in every part
+        ' (such as "1.02" and "1.2.") end the loop once both strings have run out.
         If wwwVersion = PkgVersionNum Then Return False
         Do Until loop_flag
             ' String is of the form Version = Num1.Num2.Num3...
@@ -1197,6 +1197,8 @@ Module Main
 
             If wwwVersionNum <> PkgSubVersionNum Then
                 VersionOnTheWebIsMoreRecent = (wwwVersionNum > PkgSubVersionNum)
+                loop_flag = True
+            ElseIf wwwVersion.Length = 0 And PkgVersionNum.Length = 0 Then
                 loop_flag = True
             End If
         Loop

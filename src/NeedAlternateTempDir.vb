@@ -51,8 +51,17 @@ Public Class NeedAlternateTempDir
 
     Private Function IsWritableDirectory(ByVal path As String) As Boolean
         Dim dirInfo As New System.IO.DirectoryInfo(path)
-        ' Writability is judged only from the ReadOnly attribute; nothing is written to test it.
+        ' Besides the ReadOnly attribute, a file is created and removed to test the permissions.
         Dim isWritable As Boolean = Not ((dirInfo.Attributes And System.IO.FileAttributes.ReadOnly) = System.IO.FileAttributes.ReadOnly)
+        If isWritable Then
+            Try
+                Dim probe As String = System.IO.Path.Combine(path, System.IO.Path.GetRandomFileName())
+                System.IO.File.Create(probe).Close()
+                System.IO.File.Delete(probe)
+            Catch ex As Exception
+                isWritable = False
+            End Try
+        End If
         Return isWritable
     End Function
 

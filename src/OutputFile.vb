@@ -53,7 +53,7 @@ Public Class OutputFile
                 msg += "will be overwritten. Continue?"
                 ' Answering No leaves DialogResult unset, so the dialog stays open for another
                 ' choice.
-                If MsgBox(msg, vbYesNo + vbCritical + vbQuestion, "Warning") = MsgBoxResult.No Then
+                If MsgBox(msg, vbYesNo + vbCritical, "Warning") = MsgBoxResult.No Then
                     proceed = False
                 End If
             End If

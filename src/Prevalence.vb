@@ -41,8 +41,8 @@ Public Class Prevalence
                     flag = False
                     AnyCommaInNumericEntry = True
                 Else
-                    ' Zero passes this check; only negative values are rejected here.
-                    If CDbl(parm(i)) < 0.0# Then
+                    ' Beta parameters must be strictly positive.
+                    If CDbl(parm(i)) <= 0.0# Then
                         flag = False
                     End If
                 End If

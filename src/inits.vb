@@ -265,7 +265,7 @@ Public Class inits
                 testname(i).Text = DisplayedTestName(i)
                 testname(i).Visible = True
             Next
-            SetActiveTest(SelectedTest, True)
+            SetActiveTest(SelectedTest, True, True)
             DisplayAppropriateTextBoxesAndLabels(SelectedTest)
             FirstLoad = False
         ElseIf Main.RevwgParms = True Then

@@ -170,8 +170,10 @@ Public Class ProblemDescriptionTests
                 End With
                 OnShow(Main.Prevalence,
                     Sub()
-                        Main.Prevalence.alpha.Text = "2"
+                        Main.Prevalence.alpha.Text = "0"
                         Main.Prevalence.beta.Text = "8"
+                        Main.Prevalence.ok.PerformClick()
+                        Main.Prevalence.alpha.Text = "2"
                         Main.Prevalence.ok.PerformClick()
                     End Sub)
                 OnShow(Main.Gibbs, Sub() Enter(Main.Gibbs.burnin, "7000", Main.Gibbs.ok))
@@ -200,10 +202,11 @@ Public Class ProblemDescriptionTests
                 ScriptOutputFile()
             End Sub)
         Assert.True(askedAgain)
-        Assert.Equal(3, Messages.Count)
-        Assert.Equal("Please indicate the group with higher expected values for each variable.", Messages(0))
-        Assert.StartsWith("You entered a greater initial value in Exposed population", Messages(1))
-        Assert.StartsWith("You entered a smaller initial value in Exposed population", Messages(2))
+        Assert.Equal(4, Messages.Count)
+        Assert.Equal("Both parameters must be numeric (and positive).", Messages(0))
+        Assert.Equal("Please indicate the group with higher expected values for each variable.", Messages(1))
+        Assert.StartsWith("You entered a greater initial value in Exposed population", Messages(2))
+        Assert.StartsWith("You entered a smaller initial value in Exposed population", Messages(3))
         Assert.Equal({"False", InWork("results.html"), " 2            40", "7000", "30000",
             "Pilot study prevalence", "False", "2", "8",
             InWork("unclassified.csv"), "True", InWork("unexposed.csv"), "True", InWork("exposed.csv"), "True", "ID", " 2 ",

@@ -24,9 +24,13 @@ Public Class RulesTests
     <InlineData("1.2", "1.2.0", True)>
     <InlineData("1.2.0", "1.2", False)>
     <InlineData("1.2", "1.2", False)>
+    <InlineData("1.2", "1.02", False)>
+    <InlineData("1.2", "1.2.", False)>
     Public Sub WebVersionIsComparedPartByPart(ByVal current As String, ByVal onTheWeb As String, ByVal newer As Boolean)
         Pkg.CurrentVersion = current
-        Assert.Equal(newer, VersionOnTheWebIsMoreRecent(onTheWeb))
+        Dim comparison As Tasks.Task(Of Boolean) = Tasks.Task.Run(Function() VersionOnTheWebIsMoreRecent(onTheWeb))
+        Assert.True(comparison.Wait(10000), "The comparison did not end.")
+        Assert.Equal(newer, comparison.Result)
     End Sub
 
     <Fact>
