@@ -170,11 +170,9 @@ Public Class ProblemDescriptionTests
                 End With
                 OnShow(Main.Prevalence,
                     Sub()
-                        Main.Prevalence.alpha.Text = "0"
                         Main.Prevalence.beta.Text = "8"
-                        Main.Prevalence.ok.PerformClick()
-                        Main.Prevalence.alpha.Text = "2"
-                        Main.Prevalence.ok.PerformClick()
+                        Enter(Main.Prevalence.alpha, "0", Main.Prevalence.ok)
+                        Enter(Main.Prevalence.alpha, "2", Main.Prevalence.ok)
                     End Sub)
                 OnShow(Main.Gibbs, Sub() Enter(Main.Gibbs.burnin, "7000", Main.Gibbs.ok))
                 OnShow(Main.LogOrNot,
