@@ -1,4 +1,4 @@
-' ProblemReviewal.vb - Review/edit data parameters and specify the multivariate analysis problem.
+' ProblemReviewal - Review/edit data parameters and specify the multivariate analysis problem.
 
 Option Explicit On
 
