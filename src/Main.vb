@@ -4,8 +4,7 @@ Module Main
 	Public Const DistrnSepChar = ", "
     Public Const ProblemReviewalNDigits = 4
     ''' <summary>
-    ''' Review choices returned in ProblemReviewal.No. main compares it against the same numbers
-    ''' written as literals.
+    ''' Review choices returned in ProblemReviewal.No, which main compares against them.
     ''' </summary>
     Public Const ReviewLogOrNot As Integer = 1
     Public Const ReviewPriorDistrn As Integer = 2
@@ -682,7 +681,7 @@ Module Main
 
                 ' Update most current decission on log scale measurements ..
                 ' ... if this happens to be needed.
-                If ProblemReviewal.No = 1 Then
+                If ProblemReviewal.No = ReviewLogOrNot Then
                     LogOrNot.Button1.Text = "Back to Problem Reviewal >>"   ' In case I have come back from ProblemReviewal, change label
                     Do
                         LogOrNot.ShowDialog()
@@ -705,7 +704,7 @@ Module Main
                         End If
                     Next i
 
-                ElseIf ProblemReviewal.No = 2 Then
+                ElseIf ProblemReviewal.No = ReviewPriorDistrn Then
                     PriorDistrns.ok.Text = "Back to Problem Reviewal >>"
                     ' Opens the prior step on the test picked in the review.
                     PriorDistrns.SelectedTest = ProblemReviewal.TestNo
@@ -739,7 +738,7 @@ Module Main
                         Prev.init = inits.prev.Text
                     End If
 
-                ElseIf ProblemReviewal.No = 3 Then
+                ElseIf ProblemReviewal.No = ReviewInits Then
                     inits.ok.Text = "Back to Problem Reviewal >>"
                     inits.SelectedTest = ProblemReviewal.TestNo
                     Do
@@ -754,7 +753,7 @@ Module Main
                     Prev.init = inits.prev.Text
 
 
-                ElseIf ProblemReviewal.No = 4 Then
+                ElseIf ProblemReviewal.No = ReviewGibbs Then
                     Do
                         Gibbs.ShowDialog()
                         If Gibbs.DialogResult <> DialogResult.OK Then
@@ -766,7 +765,7 @@ Module Main
                     Loop Until Gibbs.DialogResult = DialogResult.OK
 
 
-                ElseIf ProblemReviewal.No = 5 Then
+                ElseIf ProblemReviewal.No = ReviewPrevalencePrior Then
                     Do
                         Prevalence.ShowDialog()
                         If Prevalence.DialogResult <> DialogResult.OK Then
@@ -786,7 +785,7 @@ Module Main
                         Prev.theta(0) = Prevalence.alpha.Text
                         Prev.theta(1) = Prevalence.beta.Text
                     End If
-                ElseIf ProblemReviewal.No = 6 Then
+                ElseIf ProblemReviewal.No = ReviewGroupsWithHigherExpectedValues Then
                     Do
                         HigherMeansGroups.ShowDialog()
                         If HigherMeansGroups.DialogResult <> DialogResult.OK Then

@@ -10,16 +10,16 @@ Partial Public Class ProblemReviewal
     End Sub
 
     ''' <summary>
-    ''' Gibbs and BurnIn both lead to part 4, so the caller cannot tell them apart.
+    ''' Gibbs and BurnIn both give ReviewGibbs, so the caller cannot tell them apart.
     ''' </summary>
     Private Sub Gibbs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Gibbs.Click, BurnIn.Click
-        No = 4
+        No = ReviewGibbs
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
 
     Private Sub PrevPrior_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevPrior.Click
-        No = 5
+        No = ReviewPrevalencePrior
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
@@ -34,11 +34,11 @@ Partial Public Class ProblemReviewal
     End Sub
 
     ''' <summary>
-    ''' All twenty exposed and unexposed buttons give the same part 6; which one was clicked is not
-    ''' kept.
+    ''' All twenty exposed and unexposed buttons give ReviewGroupsWithHigherExpectedValues; which
+    ''' one was clicked is not kept.
     ''' </summary>
     Private Sub HigherMeansInExposedOrUnexposed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HigherMean8InUnexposed.Click, HigherMean7InUnexposed.Click, HigherMean9InUnexposed.Click, HigherMean6InUnexposed.Click, HigherMean5InUnexposed.Click, HigherMean4InUnexposed.Click, HigherMean3InUnexposed.Click, HigherMean2InUnexposed.Click, HigherMean1InUnexposed.Click, HigherMean0InUnexposed.Click, HigherMean9InExposed.Click, HigherMean8InExposed.Click, HigherMean7InExposed.Click, HigherMean6InExposed.Click, HigherMean5InExposed.Click, HigherMean4InExposed.Click, HigherMean3InExposed.Click, HigherMean2InExposed.Click, HigherMean1InExposed.Click, HigherMean0InExposed.Click
-        No = 6
+        No = ReviewGroupsWithHigherExpectedValues
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub

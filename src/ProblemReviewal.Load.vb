@@ -7,8 +7,9 @@ Partial Public Class ProblemReviewal
 
     ''' <summary>
     ''' Sections guarded by FirstLoad run only once. Later loads refresh only the sections tied to
-    ''' the edit code in No. The click handlers below set 1 for names, 2 for priors and detection
-    ''' limits, and 3 for initial values; codes 5 and 6 also select sections here.
+    ''' the edit code in No. The click handlers below set ReviewLogOrNot for names,
+    ''' ReviewPriorDistrn for priors and detection limits, and ReviewInits for initial values;
+    ''' ReviewPrevalencePrior and ReviewGroupsWithHigherExpectedValues also select sections here.
     ''' </summary>
     Private Sub ProblemReviewal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Specify the problem.
@@ -288,7 +289,7 @@ Partial Public Class ProblemReviewal
 
         ' Assign variable names.
 
-        If FirstLoad Or No = 1 Then
+        If FirstLoad Or No = ReviewLogOrNot Then
             For k = 0 To 9
                 ' IIf is an ordinary function and evaluates both arguments, so Main.NamedVar(k) is
                 ' read even for unused slots and must be indexable up to 9.
@@ -301,7 +302,7 @@ Partial Public Class ProblemReviewal
 
         ' Assign the prior distribution parameters to the array of labels.
 
-        If FirstLoad Or No = 2 Then
+        If FirstLoad Or No = ReviewPriorDistrn Then
             For k = 0 To Main.NVarsAnalyzed - 1
                 For i = 0 To 1
                     ' The normal prior of the population mean is shown as N(mean, sd), so popmean
@@ -348,7 +349,7 @@ Partial Public Class ProblemReviewal
 
         ' Assign the initial values for the MCMC iterations. 
 
-        If FirstLoad Or No = 3 Or No = 2 Or No = 6 Then
+        If FirstLoad Or No = ReviewInits Or No = ReviewPriorDistrn Or No = ReviewGroupsWithHigherExpectedValues Then
             ' The prevalence initial value is a single value, not one per variable, so it is set
             ' outside the loop.
             PrevInit.Text = RoundStr(Main.Prev.init)
@@ -367,7 +368,7 @@ Partial Public Class ProblemReviewal
         ' Assign the detection limits, shown as logs when the |
         ' variable is on the log scale but its limit is not. |
 
-        If FirstLoad Or No = 1 Or No = 2 Then
+        If FirstLoad Or No = ReviewLogOrNot Or No = ReviewPriorDistrn Then
             For k = 0 To Main.NVarsAnalyzed - 1
                 If Main.Test(k).AnyDetectionLimit Then
                     ' varname(0) is reused here as scratch text for the limit.
@@ -383,7 +384,7 @@ Partial Public Class ProblemReviewal
 
         ' Assign the prevalence parameters.
 
-        If FirstLoad Or No = 5 Then
+        If FirstLoad Or No = ReviewPrevalencePrior Then
             ' The prevalence prior uses the same m/s versus a/b labelling as the detection-limit
             ' priors.
             If Main.Prev.DefinedThroughMoments Then
@@ -397,7 +398,7 @@ Partial Public Class ProblemReviewal
 
         ' Show in which group the mean is larger.
 
-        If FirstLoad Or No = 6 Or No = 2 Then
+        If FirstLoad Or No = ReviewGroupsWithHigherExpectedValues Or No = ReviewPriorDistrn Then
             For k = 0 To Main.NVarsAnalyzed - 1
                 ' GroupWithLargerMean = 1 means the exposed group, matching first index 1. Only
                 ' the label of the group with the larger mean is shown, and it is enabled only
@@ -453,118 +454,119 @@ Partial Public Class ProblemReviewal
     End Sub
 
     ''' <summary>
-    ''' Asks the caller to edit variable names (No = 1). TestNo is not set here, so it keeps its
-    ''' previous value. Setting DialogResult closes the modal dialog.
+    ''' Asks the caller to edit variable names (No = ReviewLogOrNot). TestNo is not set here, so it
+    ''' keeps its previous value. Setting DialogResult closes the modal dialog.
     ''' </summary>
     Private Sub testnames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname7.Click, testname6.Click, testname5.Click, testname4.Click, testname3.Click, testname2.Click, testname1.Click, testname0.Click, testname9.Click, testname8.Click
-        No = 1
+        No = ReviewLogOrNot
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     ''' <summary>
-    ''' Any prior, beta or detection-limit cell of variable 0 asks for a prior edit (No = 2) of that
-    ''' variable. The caller reads No and TestNo after the dialog closes.
+    ''' Any prior, beta or detection-limit cell of variable 0 asks for a prior edit
+    ''' (No = ReviewPriorDistrn) of that variable. The caller reads No and TestNo after the dialog
+    ''' closes.
     ''' </summary>
     Private Sub PopMeanPrior0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanPriorU0.Click, PopMeanPriorE0.Click, SDBetweenPriorU0.Click, SDBetweenPriorE0.Click, SDWithinPriorU0.Click, SDWithinPriorE0.Click, BelowDetectionLimitPriorU0.Click, BelowDetectionLimitPriorE0.Click, betaU0.Click, betaE0.Click, DetectionLimit0.Click
-        No = 2
+        No = ReviewPriorDistrn
         TestNo = 0
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanPrior1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanPriorU1.Click, PopMeanPriorE1.Click, SDBetweenPriorU1.Click, SDBetweenPriorE1.Click, SDWithinPriorU1.Click, SDWithinPriorE1.Click, BelowDetectionLimitPriorU1.Click, BelowDetectionLimitPriorE1.Click, betaU1.Click, betaE1.Click, DetectionLimit1.Click
-        No = 2
+        No = ReviewPriorDistrn
         TestNo = 1
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanPrior2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanPriorU2.Click, PopMeanPriorE2.Click, SDBetweenPriorU2.Click, SDBetweenPriorE2.Click, SDWithinPriorU2.Click, SDWithinPriorE2.Click, BelowDetectionLimitPriorU2.Click, BelowDetectionLimitPriorE2.Click, betaE2.Click, betaU2.Click, DetectionLimit2.Click
-        No = 2
+        No = ReviewPriorDistrn
         TestNo = 2
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanPrior3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanPriorU3.Click, PopMeanPriorE3.Click, SDBetweenPriorU3.Click, SDBetweenPriorE3.Click, SDWithinPriorU3.Click, SDWithinPriorE3.Click, BelowDetectionLimitPriorU3.Click, BelowDetectionLimitPriorE3.Click, betaE3.Click, betaU3.Click, DetectionLimit3.Click
-        No = 2
+        No = ReviewPriorDistrn
         TestNo = 3
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanPrior4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanPriorU4.Click, PopMeanPriorE4.Click, SDBetweenPriorU4.Click, SDBetweenPriorE4.Click, SDWithinPriorU4.Click, SDWithinPriorE4.Click, BelowDetectionLimitPriorU4.Click, BelowDetectionLimitPriorE4.Click, betaE4.Click, betaU4.Click, DetectionLimit4.Click
-        No = 2
+        No = ReviewPriorDistrn
         TestNo = 4
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanPrior5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanPriorU5.Click, PopMeanPriorE5.Click, SDBetweenPriorU5.Click, SDBetweenPriorE5.Click, SDWithinPriorU5.Click, SDWithinPriorE5.Click, BelowDetectionLimitPriorU5.Click, BelowDetectionLimitPriorE5.Click, betaE5.Click, betaU5.Click, DetectionLimit5.Click
-        No = 2
+        No = ReviewPriorDistrn
         TestNo = 5
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanPrior6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanPriorU6.Click, PopMeanPriorE6.Click, SDBetweenPriorU6.Click, SDBetweenPriorE6.Click, SDWithinPriorU6.Click, SDWithinPriorE6.Click, BelowDetectionLimitPriorU6.Click, BelowDetectionLimitPriorE6.Click, betaE6.Click, betaU6.Click, DetectionLimit6.Click
-        No = 2
+        No = ReviewPriorDistrn
         TestNo = 6
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanPrior7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanPriorU7.Click, PopMeanPriorE7.Click, SDBetweenPriorU7.Click, SDBetweenPriorE7.Click, SDWithinPriorU7.Click, SDWithinPriorE7.Click, BelowDetectionLimitPriorU7.Click, BelowDetectionLimitPriorE7.Click, betaE7.Click, betaU7.Click, DetectionLimit7.Click
-        No = 2
+        No = ReviewPriorDistrn
         TestNo = 7
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanPrior8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanPriorU8.Click, PopMeanPriorE8.Click, SDBetweenPriorU8.Click, SDBetweenPriorE8.Click, SDWithinPriorU8.Click, SDWithinPriorE8.Click, BelowDetectionLimitPriorU8.Click, BelowDetectionLimitPriorE8.Click, betaU8.Click, betaE8.Click, DetectionLimit8.Click
-        No = 2
+        No = ReviewPriorDistrn
         TestNo = 8
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanPrior9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanPriorU9.Click, PopMeanPriorE9.Click, SDBetweenPriorU9.Click, SDBetweenPriorE9.Click, SDWithinPriorU9.Click, SDWithinPriorE9.Click, BelowDetectionLimitPriorU9.Click, BelowDetectionLimitPriorE9.Click, betaU9.Click, betaE9.Click, DetectionLimit9.Click
-        No = 2
+        No = ReviewPriorDistrn
         TestNo = 9
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     ''' <summary>
-    ''' Initial-value cells of variable 0 ask for an initial-value edit (No = 3). The prevalence
-    ''' initial value shares this handler and so reports TestNo = 0.
+    ''' Initial-value cells of variable 0 ask for an initial-value edit (No = ReviewInits). The
+    ''' prevalence initial value shares this handler and so reports TestNo = 0.
     ''' </summary>
     Private Sub PopMeanInit0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanInitU0.Click, PopMeanInitE0.Click, SDBetweenInitU0.Click, SDBetweenInitE0.Click, SDWithinInitU0.Click, SDWithinInitE0.Click, BelowDetectionLimitInitU0.Click, BelowDetectionLimitInitE0.Click, PrevInit.Click
-        No = 3
+        No = ReviewInits
         TestNo = 0
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanInit1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanInitU1.Click, PopMeanInitE1.Click, SDBetweenInitU1.Click, SDBetweenInitE1.Click, SDWithinInitU1.Click, SDWithinInitE1.Click, BelowDetectionLimitInitU1.Click, BelowDetectionLimitInitE1.Click
-        No = 3
+        No = ReviewInits
         TestNo = 1
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanInit2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanInitU2.Click, PopMeanInitE2.Click, SDBetweenInitU2.Click, SDBetweenInitE2.Click, SDWithinInitU2.Click, SDWithinInitE2.Click, BelowDetectionLimitInitU2.Click, BelowDetectionLimitInitE2.Click
-        No = 3
+        No = ReviewInits
         TestNo = 2
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanInit3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanInitU3.Click, PopMeanInitE3.Click, SDBetweenInitU3.Click, SDBetweenInitE3.Click, SDWithinInitU3.Click, SDWithinInitE3.Click, BelowDetectionLimitInitU3.Click, BelowDetectionLimitInitE3.Click
-        No = 3
+        No = ReviewInits
         TestNo = 3
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanInit4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanInitU4.Click, PopMeanInitE4.Click, SDBetweenInitU4.Click, SDBetweenInitE4.Click, SDWithinInitE4.Click, SDWithinInitU4.Click, BelowDetectionLimitInitU4.Click, BelowDetectionLimitInitE4.Click
-        No = 3
+        No = ReviewInits
         TestNo = 4
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanInit5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanInitU5.Click, PopMeanInitE5.Click, SDBetweenInitU5.Click, SDBetweenInitE5.Click, SDWithinInitE5.Click, SDWithinInitU5.Click, BelowDetectionLimitInitU5.Click, BelowDetectionLimitInitE5.Click
-        No = 3
+        No = ReviewInits
         TestNo = 5
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanInit6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanInitU6.Click, PopMeanInitE6.Click, SDBetweenInitU6.Click, SDBetweenInitE6.Click, SDWithinInitE6.Click, SDWithinInitU6.Click, BelowDetectionLimitInitU6.Click, BelowDetectionLimitInitE6.Click
-        No = 3
+        No = ReviewInits
         TestNo = 6
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanInit7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanInitU7.Click, PopMeanInitE7.Click, SDBetweenInitU7.Click, SDBetweenInitE7.Click, SDWithinInitE7.Click, SDWithinInitU7.Click, BelowDetectionLimitInitU7.Click, BelowDetectionLimitInitE7.Click
-        No = 3
+        No = ReviewInits
         TestNo = 7
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanInit8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanInitU8.Click, PopMeanInitE8.Click, SDBetweenInitU8.Click, SDBetweenInitE8.Click, SDWithinInitE8.Click, SDWithinInitU8.Click, BelowDetectionLimitInitU8.Click, BelowDetectionLimitInitE8.Click
-        No = 3
+        No = ReviewInits
         TestNo = 8
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     Private Sub PopMeanInit9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopMeanInitU9.Click, PopMeanInitE9.Click, SDBetweenInitE9.Click, SDWithinInitE9.Click, SDWithinInitU9.Click, BelowDetectionLimitInitU9.Click, BelowDetectionLimitInitE9.Click, SDBetweenInitU9.Click
-        No = 3
+        No = ReviewInits
         TestNo = 9
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
