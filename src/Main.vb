@@ -142,10 +142,6 @@ Module Main
     Public Const EXPOSED As Integer = 1
     Public Const UNCLASSIFIED As Integer = 2
     Public Const LowerLimit As Integer = 0, UpperLimit As Integer = 1
-    ''' <summary>
-    ''' THIS and OTHER index the two groups in TestInits mu.
-    ''' </summary>
-    Public Const THIS As Integer = 0, OTHER As Integer = 1
 
     Public RevwgParms As Boolean = False
 
@@ -869,7 +865,7 @@ Module Main
             For i = 0 To NVarsAnalyzed - 1
                 PrintLine(1, Test(i).logScale, Test(i).IndividualLevelMeans, AnalyzedVar(i))
                 PrintLine(1, Test(i).Label)
-                PrintLine(1, CBool(Test(i).GroupWithLargerMean = 1))    ' True if the exposed (coded as 1) group has the larger mean
+                PrintLine(1, Test(i).GroupWithLargerMean = EXPOSED)    ' True if the exposed group has the larger mean
                 PrintLine(1, Test(i).AnyDetectionLimit)
                 If Test(i).AnyDetectionLimit Then
                     PrintLine(1, DecimalStr(CStr(Test(i).DetectionLimit), False))
@@ -1023,12 +1019,12 @@ Module Main
         Dim i As Integer
         IncorrectDirectionInPopulationsMeansInits = 0
         For i = 0 To NVarsAnalyzed - 1
-            If Test(i).GroupWithLargerMean = THIS + 1 Then
-                If CDbl(TestInits(i).mu(OTHER)) < CDbl(TestInits(i).mu(THIS)) Then
+            If Test(i).GroupWithLargerMean = EXPOSED Then
+                If CDbl(TestInits(i).mu(EXPOSED)) < CDbl(TestInits(i).mu(UNEXPOSED)) Then
                     IncorrectDirectionInPopulationsMeansInits = -(i + 1)
                     Exit For
                 End If
-            ElseIf CDbl(TestInits(i).mu(OTHER)) > CDbl(TestInits(i).mu(THIS)) Then
+            ElseIf CDbl(TestInits(i).mu(EXPOSED)) > CDbl(TestInits(i).mu(UNEXPOSED)) Then
                 IncorrectDirectionInPopulationsMeansInits = i + 1
                 Exit For
             End If
@@ -1044,7 +1040,7 @@ Module Main
         Dim i As Integer
         Dim reply As Boolean = False
         For i = 0 To NVarsAnalyzed - 1
-            If Test(i).GroupWithLargerMean = -1 Then
+            If Test(i).GroupWithLargerMean = UNKNOWN Then
                 reply = True
                 Exit For
             End If

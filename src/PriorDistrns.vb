@@ -68,13 +68,13 @@ Public Class PriorDistrns
                 ' GroupWithLargerMean holds the index (1 exposed, 0 unexposed) of the group with
                 ' the larger population mean. It stays -1 only when the two means are exactly
                 ' equal.
-                Test(I).GroupWithLargerMean = -1 'The default value.
+                Test(I).GroupWithLargerMean = UNKNOWN 'The default value.
                 If (Test(I).popmean(1) > Test(I).popmean(0)) Then
-                    'The first group has the larger mean
-                    Test(I).GroupWithLargerMean = 1
+                    'The exposed group has the larger mean
+                    Test(I).GroupWithLargerMean = EXPOSED
                 ElseIf (Test(I).popmean(1) < Test(I).popmean(0)) Then
-                    'The second group has the larger mean
-                    Test(I).GroupWithLargerMean = 0
+                    'The unexposed group has the larger mean
+                    Test(I).GroupWithLargerMean = UNEXPOSED
                 Else
                     'Groups exactly equal -- All pde's equal, Pnull=.5
                     Test(I).GroupsWithEqualMeans = True

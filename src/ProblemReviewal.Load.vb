@@ -400,10 +400,10 @@ Partial Public Class ProblemReviewal
 
         If FirstLoad Or No = ReviewGroupsWithHigherExpectedValues Or No = ReviewPriorDistrn Then
             For k = 0 To Main.NVarsAnalyzed - 1
-                ' GroupWithLargerMean = 1 means the exposed group, matching first index 1. Only
-                ' the label of the group with the larger mean is shown, and it is enabled only
-                ' when GroupsWithEqualMeans is True.
-                PopMeanFixed = Main.Test(k).GroupWithLargerMean = 1
+                ' GroupWithLargerMean = EXPOSED matches first index 1. Only the label of the group
+                ' with the larger mean is shown, and it is enabled only when GroupsWithEqualMeans
+                ' is True.
+                PopMeanFixed = Main.Test(k).GroupWithLargerMean = EXPOSED
                 HigherMeanIn(1, k - 0).Visible = PopMeanFixed
                 HigherMeanIn(0, k - 0).Visible = Not PopMeanFixed
                 HigherMeanIn((0), k - 0).Enabled = Not PopMeanFixed And Main.Test(k).GroupsWithEqualMeans
@@ -585,7 +585,7 @@ Partial Public Class ProblemReviewal
         Else val = CDbl(x)
         ' Math.Round rounds midpoints to even by default. The Double result is converted to the
         ' String return, so trailing zeros are dropped: 2.5 shows as 2.5, not 2.5000.
-        RoundStr = Math.Round(val, 4)
+        RoundStr = Math.Round(val, ProblemReviewalNDigits)
     End Function
     Private Sub dflnk0_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles dflnk0.LinkClicked
 

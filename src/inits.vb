@@ -430,12 +430,12 @@ Public Class inits
 #Region " Changing Panel instructions "
 
     Private Sub SDBetweenE_enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles SDBetweenE.Enter
-        RangeNote.dimension = 1 : RangeNote.group = 1
+        RangeNote.dimension = SDBetween : RangeNote.group = 1
         Call ChangePanelNote()
     End Sub
 
     Private Sub SDBetweenU_enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles SDBetweenU.Enter
-        RangeNote.dimension = 1 : RangeNote.group = 0
+        RangeNote.dimension = SDBetween : RangeNote.group = 0
         Call ChangePanelNote()
     End Sub
 
@@ -448,18 +448,18 @@ Public Class inits
     End Sub
 
     Private Sub SDwithinE_enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles SDWithinE.Enter
-        RangeNote.dimension = 2 : RangeNote.group = 1
+        RangeNote.dimension = sdWithin : RangeNote.group = 1
         Call ChangePanelNote()
     End Sub
 
     Private Sub SDwithinU_enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles SDWithinU.Enter
-        RangeNote.dimension = 2 : RangeNote.group = 0
+        RangeNote.dimension = sdWithin : RangeNote.group = 0
         Call ChangePanelNote()
     End Sub
 
     Private Sub PopMeans_enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles popMeanE.Enter, popMeanU.Enter
         ' The group is left unchanged because the means note is the same for both groups.
-        RangeNote.dimension = 3
+        RangeNote.dimension = Means
         ChangePanelNote()
     End Sub
 
@@ -470,8 +470,8 @@ Public Class inits
         Dim dd(1) As String
 
         If RangeNote.dimension = Means Then
-            ' GroupWithLargerMean = 1 gives "greater". Any other value gives "lower".
-            i2 = IIf(Main.Test(SelectedTest).GroupWithLargerMean = 1, "greater", "lower")
+            ' GroupWithLargerMean = EXPOSED gives "greater". Any other value gives "lower".
+            i2 = IIf(Main.Test(SelectedTest).GroupWithLargerMean = EXPOSED, "greater", "lower")
             note.Text = "Initial mean in Exposed population is expected to be " & i2 & " or equal to Unexposed initial mean"
         Else
             mgrp = IIf(RangeNote.group = 0, "Unexposed", "Exposed")
