@@ -829,7 +829,7 @@ Module Main
             ' try to guess whether the user has done enough to warrant WinBUGS use) and
             ' programmer's knowledge (don't try to run logfile finds and check if user needs
             ' to clean up direcotories)
-            Dim Needs2UseAlternateTempDir As Boolean = AltTempDir.needed And CBool((AltTempDir.location).Length > 0)
+            Dim Needs2UseAlternateTempDir As Boolean = AltTempDir.needed And AltTempDir.location.Length > 0
             PrintLine(1, Needs2UseAlternateTempDir)
             If Needs2UseAlternateTempDir Then PrintLine(1, AltTempDir.location)
             PrintLine(1, outputfile.OutputFilename)
@@ -895,7 +895,7 @@ Module Main
             Next i
             ' Initial values: prevalence first, then for each test and group mu, optional
             ' SDWithin, SDBetween and optional p0, under the same conditions as above.
-            PrintLine(1, DecimalStr(CStr(inits.prev.Text), False))
+            PrintLine(1, DecimalStr(inits.prev.Text, False))
             For i = 0 To NVarsAnalyzed - 1
                 For j = 0 To 1
                     PrintLine(1, DecimalStr(TestInits(i).mu(j), False))
@@ -1095,7 +1095,7 @@ Module Main
         Dim tmpstr As String = String.Empty
         ' ASCII decoding is enough because only the tag and its digits and periods are searched.
         Try
-            tmpstr = System.Text.Encoding.ASCII.GetString(w.DownloadData(Pkg.ChangeLog)) & String.Empty
+            tmpstr = System.Text.Encoding.ASCII.GetString(w.DownloadData(Pkg.ChangeLog))
         Catch ex As Exception
             ' This error handling command is required in situations in which there is no internet connection
             ' Perphas it may be better not to say needs to update if not connected
@@ -1339,7 +1339,6 @@ Module Main
                 forbiddencharcont_flag = False
             End If
         Loop
-        ReDim tmp(indx_varlist)
         tmp = varlist
     End Sub
 

@@ -627,9 +627,7 @@ Public Class PriorDistrns
     End Sub
 
     Private Function DisplayedTestName(ByVal testno As Integer, Optional ByVal ForceInactive As Boolean = False) As String
-        Dim TmpLabel As String = String.Empty
-
-        TmpLabel = NamedVar(testno)
+        Dim TmpLabel As String = NamedVar(testno)
 
         ' "<< " marks the active test; ForceInactive drops it for a test being left.
         If testno = SelectedTest And Not ForceInactive Then

@@ -258,31 +258,31 @@ Partial Public Class ProblemReviewal
                 ' Rows beyond NVarsAnalyzed are hidden. NVarsAnalyzed must lie between 0 and 10,
                 ' because the layout has ten slots and the loops below index the control arrays up
                 ' to NVarsAnalyzed - 1.
-                PopMeanPrior(1, k - 0).Visible = Main.NVarsAnalyzed > k
-                PopMeanPrior(0, k - 0).Visible = Main.NVarsAnalyzed > k
-                PopMeanInit(1, k - 0).Visible = Main.NVarsAnalyzed > k
-                PopMeanInit(0, k - 0).Visible = Main.NVarsAnalyzed > k
-                SDBetweenPrior(1, k - 0).Visible = Main.NVarsAnalyzed > k
-                SDBetweenPrior(0, k - 0).Visible = Main.NVarsAnalyzed > k
-                SDBetweenInit(1, k - 0).Visible = Main.NVarsAnalyzed > k
-                SDBetweenInit(0, k - 0).Visible = Main.NVarsAnalyzed > k
+                PopMeanPrior(1, k).Visible = Main.NVarsAnalyzed > k
+                PopMeanPrior(0, k).Visible = Main.NVarsAnalyzed > k
+                PopMeanInit(1, k).Visible = Main.NVarsAnalyzed > k
+                PopMeanInit(0, k).Visible = Main.NVarsAnalyzed > k
+                SDBetweenPrior(1, k).Visible = Main.NVarsAnalyzed > k
+                SDBetweenPrior(0, k).Visible = Main.NVarsAnalyzed > k
+                SDBetweenInit(1, k).Visible = Main.NVarsAnalyzed > k
+                SDBetweenInit(0, k).Visible = Main.NVarsAnalyzed > k
                 If Main.NVarsAnalyzed > k Then
                     ' The SD-within cells of an analysed variable appear only when that variable
                     ' has individual-level means.
-                    SDWithinPrior(1, k - 0).Visible = Main.Test(k).IndividualLevelMeans
-                    SDWithinPrior(0, k - 0).Visible = Main.Test(k).IndividualLevelMeans
-                    SDWithinInit(1, k - 0).Visible = Main.Test(k).IndividualLevelMeans
-                    SDWithinInit(0, k - 0).Visible = Main.Test(k).IndividualLevelMeans
+                    SDWithinPrior(1, k).Visible = Main.Test(k).IndividualLevelMeans
+                    SDWithinPrior(0, k).Visible = Main.Test(k).IndividualLevelMeans
+                    SDWithinInit(1, k).Visible = Main.Test(k).IndividualLevelMeans
+                    SDWithinInit(0, k).Visible = Main.Test(k).IndividualLevelMeans
                 Else
-                    SDWithinPrior(1, k - 0).Visible = False
-                    SDWithinPrior(0, k - 0).Visible = False
-                    SDWithinInit(1, k - 0).Visible = False
-                    SDWithinInit(0, k - 0).Visible = False
+                    SDWithinPrior(1, k).Visible = False
+                    SDWithinPrior(0, k).Visible = False
+                    SDWithinInit(1, k).Visible = False
+                    SDWithinInit(0, k).Visible = False
                 End If
-                BelowDetectionLimitPrior(1, k - 0).Visible = Main.NVarsAnalyzed > k
-                BelowDetectionLimitPrior(0, k - 0).Visible = Main.NVarsAnalyzed > k
-                BelowDetectionLimitInit(1, k - 0).Visible = Main.NVarsAnalyzed > k
-                BelowDetectionLimitInit(0, k - 0).Visible = Main.NVarsAnalyzed > k
+                BelowDetectionLimitPrior(1, k).Visible = Main.NVarsAnalyzed > k
+                BelowDetectionLimitPrior(0, k).Visible = Main.NVarsAnalyzed > k
+                BelowDetectionLimitInit(1, k).Visible = Main.NVarsAnalyzed > k
+                BelowDetectionLimitInit(0, k).Visible = Main.NVarsAnalyzed > k
                 DetectionLimit(k).Visible = Main.NVarsAnalyzed > k
             Next
         End If
@@ -293,10 +293,10 @@ Partial Public Class ProblemReviewal
             For k = 0 To 9
                 ' IIf is an ordinary function and evaluates both arguments, so Main.NamedVar(k) is
                 ' read even for unused slots and must be indexable up to 9.
-                lblTestname(k - 0).Text = IIf(Main.NVarsAnalyzed > k, Main.NamedVar(k), String.Empty)
-                lblTestname(k - 0).Visible = Main.NVarsAnalyzed > k
-                lblExposed(k - 0).Visible = Main.NVarsAnalyzed > k
-                lblUnexposed(k - 0).Visible = Main.NVarsAnalyzed > k
+                lblTestname(k).Text = IIf(Main.NVarsAnalyzed > k, Main.NamedVar(k), String.Empty)
+                lblTestname(k).Visible = Main.NVarsAnalyzed > k
+                lblExposed(k).Visible = Main.NVarsAnalyzed > k
+                lblUnexposed(k).Visible = Main.NVarsAnalyzed > k
             Next
         End If
 
@@ -307,18 +307,18 @@ Partial Public Class ProblemReviewal
                 For i = 0 To 1
                     ' The normal prior of the population mean is shown as N(mean, sd), so popmean
                     ' 1.23456 and popsd 0.5 display as N(1.2346, 0.5).
-                    PopMeanPrior(i, k - 0).Text = "N(" & _
+                    PopMeanPrior(i, k).Text = "N(" & _
                              RoundStr(Main.Test(k).popmean(i)) & ", " & RoundStr(Main.Test(k).popsd(i)) & ")"
                     ' The uniform prior of the SD is shown as U(lower, upper), taken from columns
                     ' 0 and 1 of sdBetween.
-                    SDBetweenPrior(i, k - 0).Text = "U(" & _
+                    SDBetweenPrior(i, k).Text = "U(" & _
                              RoundStr(Main.Test(k).sdBetween(i, 0)) & ", " & RoundStr(Main.Test(k).sdBetween(i, 1)) & ")"
-                    If Main.Test(k).IndividualLevelMeans Then SDWithinPrior(i, k - 0).Text = "U(" & _
+                    If Main.Test(k).IndividualLevelMeans Then SDWithinPrior(i, k).Text = "U(" & _
                                  RoundStr(Main.Test(k).sdWithin(i, 0)) & ", " & RoundStr(Main.Test(k).sdWithin(i, 1)) & ")"
                 Next
                 If Main.Test(k).AnyDetectionLimit Then
                     For i = 0 To 1
-                        lblBeta(i, k - 0).Visible = True
+                        lblBeta(i, k).Visible = True
                         ' Beta parameters are labelled m and s when defined through moments, and a
                         ' and b otherwise. theta holds them in that order.
                         If Main.Test(k).p0(i).DefinedThroughMoments Then
@@ -326,22 +326,22 @@ Partial Public Class ProblemReviewal
                         Else
                             varname(0) = "a" : varname(1) = "b"
                         End If
-                        BelowDetectionLimitPrior(i, k - 0).Text = "(" & varname(0) & "=" & _
+                        BelowDetectionLimitPrior(i, k).Text = "(" & varname(0) & "=" & _
                         RoundStr(Main.Test(k).p0(i).theta(0)) & ", " & varname(1) & "=" & _
                         RoundStr(Main.Test(k).p0(i).theta(1)) & ")"
                     Next
                     ' Only the exposed row carries the text. Without a detection limit, the
                     ' unexposed label is hidden and the exposed one states that there is none.
-                    lblBeta(1, k - 0).Text = "Beta"
+                    lblBeta(1, k).Text = "Beta"
                 Else
-                    lblBeta(1, k - 0).Text = "No detection limit"
-                    lblBeta(0, k - 0).Visible = False
+                    lblBeta(1, k).Text = "No detection limit"
+                    lblBeta(0, k).Visible = False
                 End If
                 For i = 0 To 1
                     ' The prior and initial-value cells for the below-limit proportion, and the
                     ' limit label, show only for variables with a detection limit.
-                    BelowDetectionLimitPrior(i, k - 0).Visible = Main.Test(k).AnyDetectionLimit
-                    BelowDetectionLimitInit(i, k - 0).Visible = Main.Test(k).AnyDetectionLimit
+                    BelowDetectionLimitPrior(i, k).Visible = Main.Test(k).AnyDetectionLimit
+                    BelowDetectionLimitInit(i, k).Visible = Main.Test(k).AnyDetectionLimit
                     DetectionLimit(k).Visible = Main.Test(k).AnyDetectionLimit
                 Next
             Next
@@ -355,12 +355,12 @@ Partial Public Class ProblemReviewal
             PrevInit.Text = RoundStr(Main.Prev.init)
             For k = 0 To Main.NVarsAnalyzed - 1
                 For i = 0 To 1
-                    PopMeanInit(i, k - 0).Text = RoundStr(Main.TestInits(k).mu(i))
-                    SDBetweenInit(i, k - 0).Text = RoundStr(Main.TestInits(k).SDBetween(i))
-                    If Main.Test(k).IndividualLevelMeans Then SDWithinInit(i, k - 0).Text = RoundStr(Main.TestInits(k).SDWithin(i))
+                    PopMeanInit(i, k).Text = RoundStr(Main.TestInits(k).mu(i))
+                    SDBetweenInit(i, k).Text = RoundStr(Main.TestInits(k).SDBetween(i))
+                    If Main.Test(k).IndividualLevelMeans Then SDWithinInit(i, k).Text = RoundStr(Main.TestInits(k).SDWithin(i))
                     ' Initial values for SD within and the below-limit proportion are written only
                     ' where that column applies, so other cells keep their old text.
-                    If Main.Test(k).AnyDetectionLimit Then BelowDetectionLimitInit(i, k - 0).Text = RoundStr(Main.TestInits(k).p0(i))
+                    If Main.Test(k).AnyDetectionLimit Then BelowDetectionLimitInit(i, k).Text = RoundStr(Main.TestInits(k).p0(i))
                 Next
             Next
         End If
@@ -404,10 +404,10 @@ Partial Public Class ProblemReviewal
                 ' with the larger mean is shown, and it is enabled only when GroupsWithEqualMeans
                 ' is True.
                 PopMeanFixed = Main.Test(k).GroupWithLargerMean = EXPOSED
-                HigherMeanIn(1, k - 0).Visible = PopMeanFixed
-                HigherMeanIn(0, k - 0).Visible = Not PopMeanFixed
-                HigherMeanIn((0), k - 0).Enabled = Not PopMeanFixed And Main.Test(k).GroupsWithEqualMeans
-                HigherMeanIn((1), k - 0).Enabled = PopMeanFixed And Main.Test(k).GroupsWithEqualMeans
+                HigherMeanIn(1, k).Visible = PopMeanFixed
+                HigherMeanIn(0, k).Visible = Not PopMeanFixed
+                HigherMeanIn(0, k).Enabled = Not PopMeanFixed And Main.Test(k).GroupsWithEqualMeans
+                HigherMeanIn(1, k).Enabled = PopMeanFixed And Main.Test(k).GroupsWithEqualMeans
             Next
         End If
 
@@ -581,8 +581,7 @@ Partial Public Class ProblemReviewal
 
         Dim val As Double
 
-        If IsNumeric(x) = True Then val = CDbl(x) _
-        Else val = CDbl(x)
+        val = CDbl(x)
         ' Math.Round rounds midpoints to even by default. The Double result is converted to the
         ' String return, so trailing zeros are dropped: 2.5 shows as 2.5, not 2.5000.
         RoundStr = Math.Round(val, ProblemReviewalNDigits)
