@@ -114,7 +114,7 @@ Public Class InputDataFiles
 
     End Sub
 
-    Private Sub InputDataFile_LinkClicked(ByVal sender As System.Object, _
+    Private Sub InputDataFileUnclassified_LinkClicked(ByVal sender As System.Object, _
       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) _
       Handles InputDataFileUnclassified.LinkClicked
 
@@ -150,7 +150,7 @@ Public Class InputDataFiles
 
 #Region "Drag and Drop events"
 
-    Private Sub MyLabel1_DragEnter( _
+    Private Sub InputDataFileUnclassified_DragEnter( _
       ByVal sender As Object, _
       ByVal e As System.Windows.Forms.DragEventArgs _
     ) Handles InputDataFileUnclassified.DragEnter, _
@@ -165,7 +165,7 @@ Public Class InputDataFiles
 
     End Sub
 
-    Private Sub MyLabel1_DragDrop( _
+    Private Sub InputDataFileUnclassified_DragDrop( _
       ByVal sender As Object, _
       ByVal e As System.Windows.Forms.DragEventArgs _
     ) Handles InputDataFileUnclassified.DragDrop, _
@@ -185,7 +185,7 @@ Public Class InputDataFiles
 
     End Sub
 
-    Private Sub MyLabel2_DragEnter( _
+    Private Sub InputDataFileUnexposed_DragEnter( _
       ByVal sender As Object, _
       ByVal e As System.Windows.Forms.DragEventArgs _
     ) Handles InputDataFileUnexposed.DragEnter, _
@@ -198,7 +198,7 @@ Public Class InputDataFiles
 
     End Sub
 
-    Private Sub MyLabel2_DragDrop( _
+    Private Sub InputDataFileUnexposed_DragDrop( _
       ByVal sender As Object, _
       ByVal e As System.Windows.Forms.DragEventArgs _
     ) Handles InputDataFileUnexposed.DragDrop, _
@@ -214,7 +214,7 @@ Public Class InputDataFiles
 
     End Sub
 
-    Private Sub MyLabel3_DragEnter( _
+    Private Sub InputDataFileExposed_DragEnter( _
       ByVal sender As Object, _
       ByVal e As System.Windows.Forms.DragEventArgs _
     ) Handles InputDataFileExposed.DragEnter, _
@@ -227,7 +227,7 @@ Public Class InputDataFiles
 
     End Sub
 
-    Private Sub MyLabel3_DragDrop( _
+    Private Sub InputDataFileExposed_DragDrop( _
       ByVal sender As Object, _
       ByVal e As System.Windows.Forms.DragEventArgs _
     ) Handles InputDataFileExposed.DragDrop, _

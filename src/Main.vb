@@ -1262,7 +1262,7 @@ Module Main
         Dim DoubleQuotes As String = """"""
         Dim forbiddencharcont_flag As Boolean = True
         Dim Match As System.Text.RegularExpressions.Match
-        Dim VariableRegularExpression As String
+        Dim VariableName As String
         Dim indx_varlist As Integer = -1
         ' Make sure there are no doubled quotes, change them to a blank
         str = RegularExpressions.Regex.Replace(str, DoubleQuotes, " ")
@@ -1284,28 +1284,28 @@ Module Main
                         '"Variable" .... STANDARD CASE
                         str = str.Substring(Match.Index + 1)
                         Match = System.Text.RegularExpressions.Regex.Match(str, """")
-                        VariableRegularExpression = str.Substring(0, Match.Index)
+                        VariableName = str.Substring(0, Match.Index)
                         str = str.Substring(Match.Index + 1)
-                        VariableRegularExpression = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression, "\W+", " ")
-                        VariableRegularExpression = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression.Trim, "  ", " ")
-                        If VariableRegularExpression.Length > 0 Then
+                        VariableName = System.Text.RegularExpressions.Regex.Replace(VariableName, "\W+", " ")
+                        VariableName = System.Text.RegularExpressions.Regex.Replace(VariableName.Trim, "  ", " ")
+                        If VariableName.Length > 0 Then
                             indx_varlist += 1
                             ReDim Preserve varlist(indx_varlist)
-                            varlist(indx_varlist) = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression, " ", "_")
+                            varlist(indx_varlist) = System.Text.RegularExpressions.Regex.Replace(VariableName, " ", "_")
                         End If
                     ' Reached when the next non-blank is a comma. The text before it is then blank
                     ' and nothing is added, so this only skips the separator that follows a quoted
                     ' name.
                     Case ","
                         ' If variables are separated by "," ... that would not help
-                        VariableRegularExpression = str.Substring(0, Match.Index)
+                        VariableName = str.Substring(0, Match.Index)
                         str = str.Substring(Match.Index + 1)
-                        VariableRegularExpression = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression, "\W+", " ")
-                        VariableRegularExpression = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression.Trim, "  ", " ")
-                        If VariableRegularExpression.Length > 0 Then
+                        VariableName = System.Text.RegularExpressions.Regex.Replace(VariableName, "\W+", " ")
+                        VariableName = System.Text.RegularExpressions.Regex.Replace(VariableName.Trim, "  ", " ")
+                        If VariableName.Length > 0 Then
                             indx_varlist += 1
                             ReDim Preserve varlist(indx_varlist)
-                            varlist(indx_varlist) = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression, " ", "_")
+                            varlist(indx_varlist) = System.Text.RegularExpressions.Regex.Replace(VariableName, " ", "_")
                         End If
                     Case Else
                         ' This the case when the first Match.Value happend to be something else
@@ -1313,24 +1313,24 @@ Module Main
                         ' that seems clearer, so I just treat each case separately within the case-else block
                         Match = System.Text.RegularExpressions.Regex.Match(str, ",")
                         If Match.Success Then
-                            VariableRegularExpression = str.Substring(0, Match.Index)
+                            VariableName = str.Substring(0, Match.Index)
                             str = str.Substring(Match.Index + 1)
-                            VariableRegularExpression = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression, "\W+", " ")
-                            VariableRegularExpression = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression.Trim, "  ", " ")
-                            If VariableRegularExpression.Length > 0 Then
+                            VariableName = System.Text.RegularExpressions.Regex.Replace(VariableName, "\W+", " ")
+                            VariableName = System.Text.RegularExpressions.Regex.Replace(VariableName.Trim, "  ", " ")
+                            If VariableName.Length > 0 Then
                                 indx_varlist += 1
                                 ReDim Preserve varlist(indx_varlist)
-                                varlist(indx_varlist) = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression, " ", "_")
+                                varlist(indx_varlist) = System.Text.RegularExpressions.Regex.Replace(VariableName, " ", "_")
                             End If
                         Else
                             ' In this case, the bearer string is not changed, because there are no quotes, nor commas in it
-                            VariableRegularExpression = str
-                            VariableRegularExpression = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression, "\W+", " ")
-                            VariableRegularExpression = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression.Trim, "  ", " ")
-                            If VariableRegularExpression.Length > 0 Then
+                            VariableName = str
+                            VariableName = System.Text.RegularExpressions.Regex.Replace(VariableName, "\W+", " ")
+                            VariableName = System.Text.RegularExpressions.Regex.Replace(VariableName.Trim, "  ", " ")
+                            If VariableName.Length > 0 Then
                                 indx_varlist += 1
                                 ReDim Preserve varlist(indx_varlist)
-                                varlist(indx_varlist) = System.Text.RegularExpressions.Regex.Replace(VariableRegularExpression, " ", "_")
+                                varlist(indx_varlist) = System.Text.RegularExpressions.Regex.Replace(VariableName, " ", "_")
                             End If
                             forbiddencharcont_flag = False
                         End If

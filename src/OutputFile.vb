@@ -100,11 +100,11 @@ Public Class OutputFile
     End Sub
 
     ''' <summary>
-    ''' Runs on TextChanged, not on Click, so the companion names follow every new main file name.
+    ''' Runs on TextChanged, so the companion names follow every new main file name.
     ''' The greedy match keeps everything before the last ".html", e.g. "run.html" gives "run.odc",
     ''' "run.txt" and "run.pdf".
     ''' </summary>
-    Private Sub lblOutputFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblOutputFile.TextChanged
+    Private Sub lblOutputFile_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblOutputFile.TextChanged
 
         odcOutputFile = System.Text.RegularExpressions.Regex.Replace(OutputFilename, "(.*)\.html", "$1.odc")
         txtOutputFile = System.Text.RegularExpressions.Regex.Replace(OutputFilename, "(.*)\.html", "$1.txt")

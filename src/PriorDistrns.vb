@@ -376,52 +376,52 @@ Public Class PriorDistrns
     End Sub
 
 #Region "Test selection"
-    Private Sub Label0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname0.Click
+    Private Sub testname0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname0.Click
         If SelectedTest = 0 Then Exit Sub
         SetActiveTest(0)
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname1.Click
+    Private Sub testname1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname1.Click
         If SelectedTest = 1 Then Exit Sub
         SetActiveTest(1)
     End Sub
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname2.Click
+    Private Sub testname2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname2.Click
         If SelectedTest = 2 Then Exit Sub
         SetActiveTest(2)
     End Sub
 
-    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname3.Click
+    Private Sub testname3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname3.Click
         If SelectedTest = 3 Then Exit Sub
         SetActiveTest(3)
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname4.Click
+    Private Sub testname4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname4.Click
         If SelectedTest = 4 Then Exit Sub
         SetActiveTest(4)
     End Sub
 
-    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname5.Click
+    Private Sub testname5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname5.Click
         If SelectedTest = 5 Then Exit Sub
         SetActiveTest(5)
     End Sub
 
-    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname6.Click
+    Private Sub testname6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname6.Click
         If SelectedTest = 6 Then Exit Sub
         SetActiveTest(6)
     End Sub
 
-    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname7.Click
+    Private Sub testname7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname7.Click
         If SelectedTest = 7 Then Exit Sub
         SetActiveTest(7)
     End Sub
 
-    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname8.Click
+    Private Sub testname8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname8.Click
         If SelectedTest = 8 Then Exit Sub
         SetActiveTest(8)
     End Sub
 
-    Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname9.Click
+    Private Sub testname9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testname9.Click
         If SelectedTest = 9 Then Exit Sub
         SetActiveTest(9)
     End Sub

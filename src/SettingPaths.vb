@@ -46,7 +46,7 @@ Public Class SettingPaths
     ''' <summary>
     ''' Without setting Effect here the buttons refuse the drop; only file drops are accepted.
     ''' </summary>
-    Private Sub MyLabel_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles WinBUGSBrowse.DragEnter, RBrowse.DragEnter
+    Private Sub Browse_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles WinBUGSBrowse.DragEnter, RBrowse.DragEnter
         If (e.Data.GetDataPresent(DataFormats.FileDrop)) Then
             e.Effect = DragDropEffects.All
         End If

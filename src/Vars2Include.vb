@@ -113,7 +113,7 @@ Public Class Vars2Include
     'handlers for form controls
     Private FirstLoad As Boolean = True
 
-    Private Sub Vars2IncludeNew_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Vars2Include_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
         ' Keeps the variable names from being added twice if Load runs again on this instance.
         If FirstLoad Then

@@ -14,7 +14,7 @@ Public Class ViewOutputFiles
         InitializeComponent()
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles HtmlDataFile.LinkClicked
+    Private Sub HtmlDataFile_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles HtmlDataFile.LinkClicked
         ' Opens the path in the link text with its associated program; the designer leaves the
         ' text empty, so the caller must fill it.
         OpenWithDefaultProgram(HtmlDataFile.Text)

@@ -466,28 +466,28 @@ Public Class inits
     Private Sub ChangePanelNote()
         Dim mgrp As String
         Dim idef As String = String.Empty
-        Dim i2 As String
-        Dim dd(1) As String
+        Dim comparison As String
+        Dim bounds(1) As String
 
         If RangeNote.dimension = Means Then
             ' GroupWithLargerMean = EXPOSED gives "greater". Any other value gives "lower".
-            i2 = IIf(Main.Test(SelectedTest).GroupWithLargerMean = EXPOSED, "greater", "lower")
-            note.Text = "Initial mean in Exposed population is expected to be " & i2 & " or equal to Unexposed initial mean"
+            comparison = IIf(Main.Test(SelectedTest).GroupWithLargerMean = EXPOSED, "greater", "lower")
+            note.Text = "Initial mean in Exposed population is expected to be " & comparison & " or equal to Unexposed initial mean"
         Else
             mgrp = IIf(RangeNote.group = 0, "Unexposed", "Exposed")
             If RangeNote.dimension = SDBetween Then
-                dd(0) = Main.Test(SelectedTest).sdBetween(RangeNote.group, 0)
-                dd(1) = Main.Test(SelectedTest).sdBetween(RangeNote.group, 1)
+                bounds(0) = Main.Test(SelectedTest).sdBetween(RangeNote.group, 0)
+                bounds(1) = Main.Test(SelectedTest).sdBetween(RangeNote.group, 1)
                 ' Without individual-level means there is only one spread, so the caption says
                 ' "SD". This matches the box label set in DisplayAppropriateTextBoxesAndLabels.
                 idef = IIf(Main.Test(SelectedTest).IndividualLevelMeans, "SD Between", "SD")
             ElseIf RangeNote.dimension = sdWithin Then
-                dd(0) = Main.Test(SelectedTest).sdWithin(RangeNote.group, 0)
-                dd(1) = Main.Test(SelectedTest).sdWithin(RangeNote.group, 1)
+                bounds(0) = Main.Test(SelectedTest).sdWithin(RangeNote.group, 0)
+                bounds(1) = Main.Test(SelectedTest).sdWithin(RangeNote.group, 1)
                 idef = "SD Within"
             End If
 
-            note.Text = idef & " for " & Main.NamedVar(SelectedTest) & " must lie between " & dd(0) & " and " & dd(1) & " in " & mgrp & " population."
+            note.Text = idef & " for " & Main.NamedVar(SelectedTest) & " must lie between " & bounds(0) & " and " & bounds(1) & " in " & mgrp & " population."
         End If
         notepanel.Visible = True
     End Sub
